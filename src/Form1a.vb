@@ -31,8 +31,9 @@ Friend Class Form1a
         Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
         Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         On Error Resume Next
-        ' Errors are ignored here, so the program still ends even if the launch fails.
-        Shell((Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\advsplitter.exe"), 1)
+        ' Errors are ignored here, so the program still ends even if the launch fails. The path is
+        ' quoted for its spaces, and its "\" become "/" so that Mono finds the program's folder.
+        Shell(Replace("""" & Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\advsplitter.exe""", "\", "/"), 1)
         End
 	End Sub
 	'---------------------------------------------------------------------------------

@@ -46,9 +46,10 @@ Partial Friend Class Form7
             Label5.Text = "tuna"
             On Error Resume Next
             ' The executable path is quoted because the Program Files folder can contain spaces.
+            ' Its "\" become "/", which Windows takes too and Mono needs to find the program's folder.
             ' The job text after -tuna: is passed unquoted, and End stops this process right
             ' after.
-            Shell("""" & Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\advsplitter.exe"" -tuna:" & Form2.Text1.Text, AppWinStyle.NormalFocus)
+            Shell(Replace("""" & Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\advsplitter.exe"" -tuna:", "\", "/") & Form2.Text1.Text, AppWinStyle.NormalFocus)
             End
         End If
         If answer = CStr(MsgBoxResult.No) Then

@@ -75,13 +75,13 @@ Friend Class Form8
             System.Windows.Forms.Application.DoEvents()
             ' Passing 1 + FileLen(setup1) as the position appends the record. Str adds a leading
             ' space to positive numbers, so a 5000-byte source gives ": 5000:".
-            FilePut(1, ".JPGM." + b1 + ":::" + Str(FileLen(Form2.Label5.Text)) + ":::" + Form2.List1.Items(0), 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe"))
+            FilePut(1, ".JPGM." + b1 + ":::" + Str(FileLen(Form2.Label5.Text)) + ":::" + CStr(Form2.List1.Items(0)), 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe"))
             FileClose(1)
         End If
         If FileLen(Form2.Label5.Text) > 2147483648 Then
             FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", OpenMode.Binary, OpenAccess.Write)
             System.Windows.Forms.Application.DoEvents()
-            FilePut(1, ".JPGM." + b1 + ":::" + Str(FileLen(Form2.Label5.Text)) + ":::" + Form2.List1.Items(0), 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe"))
+            FilePut(1, ".JPGM." + b1 + ":::" + Str(FileLen(Form2.Label5.Text)) + ":::" + CStr(Form2.List1.Items(0)), 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe"))
             FileClose(1)
         End If
         If FileLen(Form2.Label5.Text) < 2147483648 Then
