@@ -36,16 +36,16 @@ Friend Module Ui
 
     ''' <summary>
     ''' Pumps the message loop, where the forms' timers do the work, until done() holds. An error
-    ''' goes to Application.ThreadException, as the program's message loop hands it on.
+    ''' that a step raises goes to onError, where the program's message loop would hand it on.
     ''' </summary>
-    Public Sub PumpUntil(ByVal done As Func(Of Boolean))
+    Public Sub PumpUntil(ByVal done As Func(Of Boolean), Optional ByVal onError As Action = Nothing)
         Dim deadline As Date = Now.AddSeconds(60)
         Do Until done()
             If Now > deadline Then Throw New TimeoutException()
             Try
                 Application.DoEvents()
-            Catch ex As Exception
-                Application.OnThreadException(ex)
+            Catch ex As Exception When onError IsNot Nothing
+                onError()
             End Try
             Threading.Thread.Sleep(5)
         Loop

@@ -27,16 +27,10 @@ Public Class UninstallAndErrorTests
                                                     forms.Form10.Close()
                                                 End If
                                             End Sub
-                   ' What My.Application does with an error that nothing handles.
-                   Dim handler As New Threading.ThreadExceptionEventHandler(Sub(s, e) advsplitter.My.MyApplication.ShowCriticalError())
-                   AddHandler Application.ThreadException, handler
-                   Try
-                       watcher.Start()
-                       PressSplit(Path.Combine(root, "data.bin"), Path.Combine(root, "out"), "2")
-                       PumpUntil(Function() shown)
-                   Finally
-                       RemoveHandler Application.ThreadException, handler
-                   End Try
+                   watcher.Start()
+                   PressSplit(Path.Combine(root, "data.bin"), Path.Combine(root, "out"), "2")
+                   ' An error that nothing handles goes where My.Application's UnhandledException sends it.
+                   PumpUntil(Function() shown, AddressOf advsplitter.My.MyApplication.ShowCriticalError)
                    Assert.True(form1Disabled)
                    Assert.True(forms.Form1.Enabled)
                End Sub)
