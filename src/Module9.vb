@@ -4,6 +4,7 @@ Module Module9
     Private X As Long
     Private Whole As Long
     Private Part As Long
+    Private SetupLength As Long
     ''' <summary>
     ''' Appends the file in Form9.TextBox1 to a setup stub under Program Files, in 20 MiB
     ''' (20971520-byte) blocks. The stub is chosen by the size of Form2.Label5 against 2 GiB.
@@ -18,6 +19,7 @@ Module Module9
 
 
             FileOpen(2, Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\Setup.exe", OpenMode.Binary) 'changing to @binary will solve problems
+            SetupLength = FileLen(Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\Setup.exe")
 
             ' For example, 50,000,000 bytes gives Whole 2 and Part 8,056,960.
             Whole = FileLen(Form9.TextBox1.Text) \ 20971520
@@ -32,6 +34,7 @@ Module Module9
             FileOpen(1, Form9.TextBox1.Text, OpenMode.Binary)
 
             FileOpen(2, Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\setup_.NET.exe", OpenMode.Binary) 'changing to @binary will solve problems
+            SetupLength = FileLen(Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\setup_.NET.exe")
             Whole = FileLen(Form9.TextBox1.Text) \ 20971520
             Part = FileLen(Form9.TextBox1.Text) Mod 20971520
             Buffer = New String(vbNullChar, 20971520)
@@ -44,8 +47,8 @@ Module Module9
             If FileLen(Form2.Label5.Text) < 2147483648 Then
                 FileGet(1, Buffer, Pointer)
 
-                ' The write offset is the read offset shifted by the stub file's length.
-                FilePut(2, Buffer, Pointer + FileLen(Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\Setup.exe"))
+                ' The write offset is the read offset shifted by the stub file's length before the first block.
+                FilePut(2, Buffer, Pointer + SetupLength)
                 Pointer = Pointer + 20971520
                 Form7.ProgressBar3.Value = Math.Round(100 * Pointer / FileLen(Form9.TextBox1.Text), 0)
                 Application.DoEvents()
@@ -54,7 +57,7 @@ Module Module9
             If FileLen(Form2.Label5.Text) > 2147483648 Then
                 FileGet(1, Buffer, Pointer)
 
-                FilePut(2, Buffer, Pointer + FileLen(Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\Setup_.NET.exe"))
+                FilePut(2, Buffer, Pointer + SetupLength)
                 Pointer = Pointer + 20971520
                 Form7.ProgressBar3.Value = Math.Round(100 * Pointer / FileLen(Form9.TextBox1.Text), 0)
                 Application.DoEvents()
@@ -68,7 +71,7 @@ Module Module9
             ' When Part is 0 this buffer is empty and nothing more is written.
             Buffer = New String(vbNullChar, Part)
             FileGet(1, Buffer, Pointer)
-            FilePut(2, Buffer, Pointer + FileLen(Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\Setup.exe"))
+            FilePut(2, Buffer, Pointer + SetupLength)
             Form7.ProgressBar3.Value = Math.Round(100 * Pointer / FileLen(Form9.TextBox1.Text), 0)
             FileClose(1)
             FileClose(2)
@@ -78,7 +81,7 @@ Module Module9
 
             Buffer = New String(vbNullChar, Part)
             FileGet(1, Buffer, Pointer)
-            FilePut(2, Buffer, Pointer + FileLen(Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\Setup_.NET.exe"))
+            FilePut(2, Buffer, Pointer + SetupLength)
             Form7.ProgressBar3.Value = Math.Round(100 * Pointer / FileLen(Form9.TextBox1.Text), 0)
             FileClose(1)
             FileClose(2)

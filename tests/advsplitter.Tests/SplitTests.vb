@@ -29,7 +29,7 @@ Public Class SplitTests
         Ui.Run(Sub()
                    Dim root As String = NewFolders()
                    RandomFile(root, "data.bin", 40000)
-                   Dim image As Byte() = RandomFile(root, "start.png", 3000)
+                   Dim image As Byte() = RandomFile(root, "start.png", 20971520 + 3000)
                    Dim output As String = Path.Combine(root, "out")
                    forms.Form9.Text1.Text = "Hello world"
                    forms.Form9.Check2.Checked = True
@@ -40,7 +40,7 @@ Public Class SplitTests
 
                    Dim template As Byte() = File.ReadAllBytes(Path.Combine(InstallFolder(), "setup32.exe"))
                    Dim expected As IEnumerable(Of Byte) = template.Concat(Latin1(".JPGM.data.bin(4).ASG::: 40000:::4" & "CTK")).Concat(image) _
-                       .Concat(Latin1("CTK" & """ 3000" & "MUGA" & "Hello" & Chr(1) & "world" & Space(53)))
+                       .Concat(Latin1("CTK" & """ 20974520" & "MUGA" & "Hello" & Chr(1) & "world" & Space(53)))
                    Assert.Equal(expected, File.ReadAllBytes(Path.Combine(output, "Merger.exe")))
                    Assert.Equal(10000, New FileInfo(Path.Combine(output, "data.bin(4).ASG")).Length)
                End Sub)
