@@ -8,8 +8,8 @@ Friend Class Form1b
     Private Const HWND_NOTOPMOST As Short = -2
     Private Const SWP_NOMOVE As Short = 2
     Private Const SWP_NOSIZE As Short = 1
-    Private Const TOPMOST_FLAGS As Boolean = True
-    Private Declare Function SetWindowPos Lib "User32" (ByVal hwnd As Long, ByVal hWndInsertAfter As Long, ByVal X As Long, ByRef Y As Object, ByVal cx As Long, ByVal cy As Long, ByVal wFlags As Long) As Long
+    Private Const TOPMOST_FLAGS As Short = SWP_NOMOVE Or SWP_NOSIZE
+    Private Declare Function SetWindowPos Lib "User32" (ByVal hwnd As IntPtr, ByVal hWndInsertAfter As IntPtr, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal wFlags As Integer) As Integer
     Public Sub MakeNormal(ByRef hwnd As Long)
         Call SetWindowPos(hwnd, HWND_NOTOPMOST, 0, CInt(0), 0, 0, TOPMOST_FLAGS)
     End Sub

@@ -8,8 +8,8 @@ Partial Friend Class Form7
 	Private Const HWND_NOTOPMOST As Short = -2
 	Private Const SWP_NOMOVE As Short = &H2s
 	Private Const SWP_NOSIZE As Short = 1
-	Private Const TOPMOST_FLAGS As Boolean = SWP_NOMOVE Or SWP_NOSIZE
-	Private Declare Function SetWindowPos Lib "User32" (ByVal hwnd As Long, ByVal hWndInsertAfter As Long, ByVal X As Long, ByRef Y As Object, ByVal cx As Long, ByVal cy As Long, ByVal wFlags As Long) As Long
+	Private Const TOPMOST_FLAGS As Short = SWP_NOMOVE Or SWP_NOSIZE
+	Private Declare Function SetWindowPos Lib "User32" (ByVal hwnd As IntPtr, ByVal hWndInsertAfter As IntPtr, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal wFlags As Integer) As Integer
 
 	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
 		MyBase.New()

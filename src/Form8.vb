@@ -40,7 +40,7 @@ Friend Class Form8
 
     ''' <summary>
     ''' Builds the merger by copying a template and appending marker records to its end. Files under
-    ''' 2147483648 bytes use the Setup.exe set, and larger ones use the setup_.NET.exe set. Every
+    ''' 2147483648 bytes use the Setup.exe set, and the others use the setup_.NET.exe set. Every
     ''' step below is written once per set.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer2.Tick
@@ -57,7 +57,7 @@ Friend Class Form8
         If FileLen(Form2.Label5.Text) < 2147483648 Then
             If Dir(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe") <> "" Then Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe")
         End If
-        If FileLen(Form2.Label5.Text) > 2147483648 Then
+        If FileLen(Form2.Label5.Text) >= 2147483648 Then
             If Dir(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe") <> "" Then Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe")
         End If
         If FileLen(Form2.Label5.Text) < 2147483648 Then
@@ -66,7 +66,7 @@ Friend Class Form8
             FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup32.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe")
             FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup32.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe")
         End If
-        If FileLen(Form2.Label5.Text) > 2147483648 Then
+        If FileLen(Form2.Label5.Text) >= 2147483648 Then
             FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup32_.NET.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe")
             FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup32_.NET.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
         End If
@@ -78,7 +78,7 @@ Friend Class Form8
             FilePut(1, ".JPGM." + b1 + ":::" + Str(FileLen(Form2.Label5.Text)) + ":::" + CStr(Form2.List1.Items(0)), 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe"))
             FileClose(1)
         End If
-        If FileLen(Form2.Label5.Text) > 2147483648 Then
+        If FileLen(Form2.Label5.Text) >= 2147483648 Then
             FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", OpenMode.Binary, OpenAccess.Write)
             System.Windows.Forms.Application.DoEvents()
             FilePut(1, ".JPGM." + b1 + ":::" + Str(FileLen(Form2.Label5.Text)) + ":::" + CStr(Form2.List1.Items(0)), 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe"))
@@ -91,7 +91,7 @@ Friend Class Form8
             Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe")
             FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe")
         End If
-        If FileLen(Form2.Label5.Text) > 2147483648 Then
+        If FileLen(Form2.Label5.Text) >= 2147483648 Then
             Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
             FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
         End If
@@ -104,7 +104,7 @@ Friend Class Form8
             System.Windows.Forms.Application.DoEvents()
             FileClose(1)
         End If
-        If FileLen(Form2.Label5.Text) > 2147483648 Then
+        If FileLen(Form2.Label5.Text) >= 2147483648 Then
             FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", OpenMode.Binary, OpenAccess.Write)
             System.Windows.Forms.Application.DoEvents()
             FilePut(1, "CTK", 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe"))
@@ -115,7 +115,7 @@ Friend Class Form8
             Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe")
             FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe")
         End If
-        If FileLen(Form2.Label5.Text) > 2147483648 Then
+        If FileLen(Form2.Label5.Text) >= 2147483648 Then
             Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
             FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
         End If
@@ -136,7 +136,7 @@ Friend Class Form8
             Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe")
             FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe")
         End If
-        If FileLen(Form2.Label5.Text) > 2147483648 Then
+        If FileLen(Form2.Label5.Text) >= 2147483648 Then
             Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
             FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
         End If
@@ -150,7 +150,7 @@ Friend Class Form8
             Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe")
             FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe")
         End If
-        If FileLen(Form2.Label5.Text) > 2147483648 Then
+        If FileLen(Form2.Label5.Text) >= 2147483648 Then
             System.Windows.Forms.Application.DoEvents()
             FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", OpenMode.Binary, OpenAccess.Write)
             System.Windows.Forms.Application.DoEvents()
@@ -171,7 +171,7 @@ Friend Class Form8
                 FileClose(1)
             End If
         End If
-        If FileLen(Form2.Label5.Text) > 2147483648 Then
+        If FileLen(Form2.Label5.Text) >= 2147483648 Then
             If Form9.Text2.Text = "" Then
                 System.Windows.Forms.Application.DoEvents()
                 FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", OpenMode.Binary, OpenAccess.Write)
@@ -190,7 +190,7 @@ Friend Class Form8
                 FileClose(1)
             End If
         End If
-        If FileLen(Form2.Label5.Text) > 2147483648 Then
+        If FileLen(Form2.Label5.Text) >= 2147483648 Then
             If Form9.Text2.Text <> "" Then
                 System.Windows.Forms.Application.DoEvents()
                 FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", OpenMode.Binary, OpenAccess.Write)
@@ -203,7 +203,7 @@ Friend Class Form8
             Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe")
             FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe")
         End If
-        If FileLen(Form2.Label5.Text) > 2147483648 Then
+        If FileLen(Form2.Label5.Text) >= 2147483648 Then
             Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
             FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
         End If
@@ -214,7 +214,7 @@ Friend Class Form8
                 Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe")
                 FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe")
             End If
-            If FileLen(Form2.Label5.Text) > 2147483648 Then
+            If FileLen(Form2.Label5.Text) >= 2147483648 Then
                 Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
                 FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
             End If
@@ -227,7 +227,7 @@ Friend Class Form8
                     System.Windows.Forms.Application.DoEvents()
                     FileClose(1)
                 End If
-                If FileLen(Form2.Label5.Text) > 2147483648 Then
+                If FileLen(Form2.Label5.Text) >= 2147483648 Then
                     FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", OpenMode.Binary, OpenAccess.Write)
                     FilePut(1, "MUGAjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjj", 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe"))
                     System.Windows.Forms.Application.DoEvents()
@@ -241,7 +241,7 @@ Friend Class Form8
                     System.Windows.Forms.Application.DoEvents()
                     FileClose(1)
                 End If
-                If FileLen(Form2.Label5.Text) > 2147483648 Then
+                If FileLen(Form2.Label5.Text) >= 2147483648 Then
                     FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", OpenMode.Binary, OpenAccess.Write)
                     FilePut(1, "MUGEjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjj", 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe"))
                     System.Windows.Forms.Application.DoEvents()
@@ -255,7 +255,7 @@ Friend Class Form8
                 Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe")
                 FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe")
             End If
-            If FileLen(Form2.Label5.Text) > 2147483648 Then
+            If FileLen(Form2.Label5.Text) >= 2147483648 Then
                 Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
                 FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
             End If
@@ -277,7 +277,7 @@ Friend Class Form8
                     System.Windows.Forms.Application.DoEvents()
                     FileClose(1)
                 End If
-                If FileLen(Form2.Label5.Text) > 2147483648 Then
+                If FileLen(Form2.Label5.Text) >= 2147483648 Then
                     FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", OpenMode.Binary, OpenAccess.Write)
                     FilePut(1, "MUGA" + x + y, 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe"))
                     System.Windows.Forms.Application.DoEvents()
@@ -291,7 +291,7 @@ Friend Class Form8
                     System.Windows.Forms.Application.DoEvents()
                     FileClose(1)
                 End If
-                If FileLen(Form2.Label5.Text) > 2147483648 Then
+                If FileLen(Form2.Label5.Text) >= 2147483648 Then
                     FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", OpenMode.Binary, OpenAccess.Write)
                     FilePut(1, "MUGE" + x + y, 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe"))
                     System.Windows.Forms.Application.DoEvents()
@@ -301,15 +301,15 @@ Friend Class Form8
         End If
 
         Form7.Visible = False
-        ' From here on, every error is ignored. A failed copy, delete or readme write does not
-        ' stop the success message.
-        On Error Resume Next
         If FileLen(Form2.Label5.Text) < 2147483648 Then
             FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe", Form2.Text1.Text + "\Merger.exe")
         End If
-        If FileLen(Form2.Label5.Text) > 2147483648 Then
+        If FileLen(Form2.Label5.Text) >= 2147483648 Then
             FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", Form2.Text1.Text + "\Merger.exe")
         End If
+        ' From here on, every error is ignored. A failed delete or readme write does not stop the
+        ' success message; a failed merger copy above does.
+        On Error Resume Next
         ' temp.dat in the output folder is deleted. Under Resume Next, a missing file is skipped.
         Kill(Form2.Text1.Text + "\temp.dat")
         FileOpen(1, Form2.Text1.Text + "\Readme.txt", OpenMode.Output, OpenAccess.Write)

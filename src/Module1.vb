@@ -29,14 +29,17 @@ Module Module1
         Dim lResult As Long
         Dim sPath As String
         Dim udtBI As BrowseInfo
+        ' The title gets memory of its own, freed once the dialog has returned.
+        Dim hTitle As IntPtr = Runtime.InteropServices.Marshal.StringToHGlobalAnsi(sPrompt)
 
         With udtBI
             .hwndOwner = hwndOwner
-            .lpszTitle = lstrcat(sPrompt, "")
+            .lpszTitle = hTitle.ToInt64()
             .ulFlags = BIF_RETURNONLYFSDIRS
         End With
 
         lpIDList = SHBrowseForFolder(udtBI)
+        Runtime.InteropServices.Marshal.FreeHGlobal(hTitle)
 
         If lpIDList Then
             ' The buffer is pre-filled with MAX_PATH nulls so the API has room, and the path ends

@@ -88,13 +88,14 @@ Module Module3
             uc.Value = uc.Max
 
 
-            ' From here to the end of the sub, errors are ignored, including progress overflow on
-            ' the last piece.
+            ' Errors in these progress updates are ignored, including progress overflow on the last
+            ' piece.
             On Error Resume Next
             Form7.ProgressBar2.Value += Len(Bufer)
             Form7.Label7.Text = CLng(Form7.Label7.Text) + Len(Bufer)
             Form7.Label8.Text = Math.Round(100 * CLng(Form7.Label7.Text) / (FileLen(bir)), 0)
             Form7.Label9.Text = Form7.Label1.Text & " (" & "100%)"
+            On Error GoTo 0
 
             ' This adds Part, so Pointer lands on the first byte of the next piece.
             Pointer = Pointer + 0 + (CLng(Split(VB6.GetItemString(Form2.List2, 0))(0)) - 20480 * Whole)

@@ -11,14 +11,19 @@ Module Module9
     ''' </summary>
     Public Sub copycopycopycopy()
 
-        ' A source of exactly 2147483648 bytes matches neither this branch nor the next one.
         If FileLen(Form2.Label5.Text) < 2147483648 Then
 
             Pointer = 1
             FileOpen(1, Form9.TextBox1.Text, OpenMode.Binary)
 
 
-            FileOpen(2, Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\Setup.exe", OpenMode.Binary) 'changing to @binary will solve problems
+            ' If the stub can't be opened, the image is closed before the error goes on.
+            Try
+                FileOpen(2, Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\Setup.exe", OpenMode.Binary) 'changing to @binary will solve problems
+            Catch
+                FileClose(1)
+                Throw
+            End Try
             SetupLength = FileLen(Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\Setup.exe")
 
             ' For example, 50,000,000 bytes gives Whole 2 and Part 8,056,960.
@@ -28,12 +33,18 @@ Module Module9
         End If
 
 
-        If FileLen(Form2.Label5.Text) > 2147483648 Then
+        If FileLen(Form2.Label5.Text) >= 2147483648 Then
 
             Pointer = 1
             FileOpen(1, Form9.TextBox1.Text, OpenMode.Binary)
 
-            FileOpen(2, Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\setup_.NET.exe", OpenMode.Binary) 'changing to @binary will solve problems
+            ' If the stub can't be opened, the image is closed before the error goes on.
+            Try
+                FileOpen(2, Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\setup_.NET.exe", OpenMode.Binary) 'changing to @binary will solve problems
+            Catch
+                FileClose(1)
+                Throw
+            End Try
             SetupLength = FileLen(Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\setup_.NET.exe")
             Whole = FileLen(Form9.TextBox1.Text) \ 20971520
             Part = FileLen(Form9.TextBox1.Text) Mod 20971520
@@ -54,7 +65,7 @@ Module Module9
                 Application.DoEvents()
             End If
 
-            If FileLen(Form2.Label5.Text) > 2147483648 Then
+            If FileLen(Form2.Label5.Text) >= 2147483648 Then
                 FileGet(1, Buffer, Pointer)
 
                 FilePut(2, Buffer, Pointer + SetupLength)
@@ -77,7 +88,7 @@ Module Module9
             FileClose(2)
         End If
 
-        If FileLen(Form2.Label5.Text) > 2147483648 Then
+        If FileLen(Form2.Label5.Text) >= 2147483648 Then
 
             Buffer = New String(vbNullChar, Part)
             FileGet(1, Buffer, Pointer)
