@@ -2,15 +2,15 @@ Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 
 Module Module3
     ''' <summary>
-    ''' Copies bir into numbered "(n).ASG" pieces beside iki. uc is late-bound and only needs Max
-    ''' and Value.
+    ''' Copies sourcePath into numbered "(n).ASG" pieces beside piecePath. pieceBar is late-bound
+    ''' and only needs Max and Value.
     ''' </summary>
-    Public Sub copyfiles(ByRef bir As String, ByRef iki As String, ByRef uc As Object)
-        If Dir(iki, vbNormal) = Nothing Then
+    Public Sub copyfiles(ByRef sourcePath As String, ByRef piecePath As String, ByRef pieceBar As Object)
+        If Dir(piecePath, vbNormal) = Nothing Then
         Else
-            Kill(iki)
+            Kill(piecePath)
         End If
-        Dim Bufer As String
+        Dim Buffer As String
         Dim Pointer As Long
         Dim Whole As Long
         Dim Part As Long
@@ -23,10 +23,10 @@ Module Module3
 
             Pointer1 = 1
 
-            FileOpen(1, bir, OpenMode.Binary) 'changing to @binary will solve problems
-            ' Splitting iki on its own file name leaves its folder. The piece name is that folder,
-            ' the file name and "(Text2).ASG".
-            FileOpen(2, Split(iki, Dir(iki, vbNormal))(0) & Dir(iki, vbNormal) & "(" & Form7.Text2.Text & ")" & ".ASG", OpenMode.Binary)
+            FileOpen(1, sourcePath, OpenMode.Binary) 'changing to @binary will solve problems
+            ' Splitting piecePath on its own file name leaves its folder. The piece name is that
+            ' folder, the file name and "(Text2).ASG".
+            FileOpen(2, Split(piecePath, Dir(piecePath, vbNormal))(0) & Dir(piecePath, vbNormal) & "(" & Form7.Text2.Text & ")" & ".ASG", OpenMode.Binary)
 
             ' Piece size is the first token of List2 item 0, copied in 20480-byte blocks. For
             ' example, 50000 gives Whole 2 and Part 8960.
@@ -34,7 +34,7 @@ Module Module3
             Part = CLng(Split(VB6.GetItemString(Form2.List2, 0))(0)) Mod 20480
 
 
-            Bufer = New String(vbNullChar, 20480)
+            Buffer = New String(vbNullChar, 20480)
 
             If Pointer = 1 Then
             Else
@@ -42,15 +42,14 @@ Module Module3
                     Pointer1 = 1
                 End If
             End If
-3:
             Form7.Label10.Text = "Source: " & Dir(Form2.Label5.Text, vbNormal)
-            Form7.Label6.Text = Dir(bir, vbNormal)
-            Form7.Label4.Text = "Creating piece: '" & Split(Split(iki, Dir(iki, vbNormal))(0) & Dir(iki, vbNormal) & "(" & Form7.Text2.Text & ")" & ".ASG", Form2.Text1.Text & "\")(1) & "'"
+            Form7.Label6.Text = Dir(sourcePath, vbNormal)
+            Form7.Label4.Text = "Creating piece: '" & Split(Split(piecePath, Dir(piecePath, vbNormal))(0) & Dir(piecePath, vbNormal) & "(" & Form7.Text2.Text & ")" & ".ASG", Form2.Text1.Text & "\")(1) & "'"
 
-            Form7.List1.Items.Add(Split(iki, Dir(iki, vbNormal))(0) & Dir(iki, vbNormal) & "(" & Form7.Text2.Text & ")" & ".ASG")
+            Form7.List1.Items.Add(Split(piecePath, Dir(piecePath, vbNormal))(0) & Dir(piecePath, vbNormal) & "(" & Form7.Text2.Text & ")" & ".ASG")
 
             ' One piece's share of the source sets the bar for the current piece.
-            uc.Max = FileLen(Form2.Label5.Text) / CLng(VB6.GetItemString(Form2.List1, 0))
+            pieceBar.Max = FileLen(Form2.Label5.Text) / CLng(VB6.GetItemString(Form2.List1, 0))
             For i As Long = 1 To Whole
                 If Form7.WindowState = FormWindowState.Minimized Then
                     Form7.Text = Math.Round(Form7.ProgressBar2.Value * 100 / Form7.ProgressBar2.Max, 0) & "% / " & Split(Form7.Label10.Text, ": ")(1)
@@ -61,47 +60,47 @@ Module Module3
 
                 ' Pointer is not reset per piece, so each piece continues reading where the
                 ' previous one stopped. Pointer1 restarts at 1 in every piece file.
-                FileGet(1, Bufer, Pointer)
+                FileGet(1, Buffer, Pointer)
 
-                FilePut(2, Bufer, Pointer1)
+                FilePut(2, Buffer, Pointer1)
                 Pointer = Pointer + 20480
                 Pointer1 = Pointer1 + 20480
 
-                Form7.ProgressBar2.Value += Len(Bufer)
-                Form7.Label7.Text = CLng(Form7.Label7.Text) + Len(Bufer)
-                Form7.Label8.Text = Math.Round(100 * CLng(Form7.Label7.Text) / (FileLen(bir)), 0)
+                Form7.ProgressBar2.Value += Len(Buffer)
+                Form7.Label7.Text = CLng(Form7.Label7.Text) + Len(Buffer)
+                Form7.Label8.Text = Math.Round(100 * CLng(Form7.Label7.Text) / (FileLen(sourcePath)), 0)
                 Form7.Label9.Text = Form7.Label1.Text & " (" & Math.Round(Form7.ProgressBar2.Value * 100 / Form7.ProgressBar2.Max, 0) & "%)"
 
-                If Pointer1 < uc.Max Then
-                    uc.Value = Pointer1
+                If Pointer1 < pieceBar.Max Then
+                    pieceBar.Value = Pointer1
                 Else
-                    uc.Value = uc.Max
+                    pieceBar.Value = pieceBar.Max
 
                 End If
                 Application.DoEvents()
             Next i
-            Bufer = New String(vbNullChar, Part)
+            Buffer = New String(vbNullChar, Part)
 
-            FileGet(1, Bufer, Pointer)
-            FilePut(2, Bufer, Pointer1)
+            FileGet(1, Buffer, Pointer)
+            FilePut(2, Buffer, Pointer1)
 
-            uc.Value = uc.Max
+            pieceBar.Value = pieceBar.Max
 
 
             ' Errors in these progress updates are ignored, including progress overflow on the last
             ' piece.
             On Error Resume Next
-            Form7.ProgressBar2.Value += Len(Bufer)
-            Form7.Label7.Text = CLng(Form7.Label7.Text) + Len(Bufer)
-            Form7.Label8.Text = Math.Round(100 * CLng(Form7.Label7.Text) / (FileLen(bir)), 0)
+            Form7.ProgressBar2.Value += Len(Buffer)
+            Form7.Label7.Text = CLng(Form7.Label7.Text) + Len(Buffer)
+            Form7.Label8.Text = Math.Round(100 * CLng(Form7.Label7.Text) / (FileLen(sourcePath)), 0)
             Form7.Label9.Text = Form7.Label1.Text & " (" & "100%)"
             On Error GoTo 0
 
             ' This adds Part, so Pointer lands on the first byte of the next piece.
-            Pointer = Pointer + 0 + (CLng(Split(VB6.GetItemString(Form2.List2, 0))(0)) - 20480 * Whole)
+            Pointer = Pointer + (CLng(Split(VB6.GetItemString(Form2.List2, 0))(0)) - 20480 * Whole)
             FileClose(1)
             FileClose(2)
-            Bufer = ""
+            Buffer = ""
             Form7.Text1.Text = CLng(Form7.Text1.Text) - 1
             ' At -1 all pieces are done and the labels stay as they are. Otherwise Label1 shows "k
             ' of n" and Text2 takes k for the next file name.
@@ -110,7 +109,6 @@ Module Module3
                 Form7.Label1.Text = CLng(VB6.GetItemString(Form2.List1, 0)) - CLng(Form7.Text1.Text) & " of " & VB6.GetItemString(Form2.List1, 0)
                 Form7.Text2.Text = Split(Form7.Label1.Text, " of ")(0)
             End If
-1:
         Next
         ' The second token of List2 item 0 is the odd remainder. Its range starts after all
         ' pieces: size 1000 with 3 pieces and remainder 200 gives 3001 to 3200.
@@ -119,10 +117,9 @@ Module Module3
             Form8.Label2.Text = Split(VB6.GetItemString(Form2.List2, 0))(1)
             Form8.Label5.Text = (CLng(Split(VB6.GetItemString(Form2.List2, 0))(0)) * CLng(VB6.GetItemString(Form2.List1, 0))) + 1
 
-            Form8.Label6.Text = CLng(Form8.Label5.Text) + 0 + CLng(Split(VB6.GetItemString(Form2.List2, 0))(1)) - 1
+            Form8.Label6.Text = CLng(Form8.Label5.Text) + CLng(Split(VB6.GetItemString(Form2.List2, 0))(1)) - 1
         End If
         Form8.Timer1.Enabled = True
-2:
     End Sub
 
 
