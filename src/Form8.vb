@@ -98,7 +98,7 @@ Friend Class Form8
         If FileLen(Form2.Label5.Text) < 2147483648 Then
             FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe", OpenMode.Binary, OpenAccess.Write)
             System.Windows.Forms.Application.DoEvents()
-            ' First "CTK" marker. A second one follows after the optional copycopycopycopy call,
+            ' First "CTK" marker. A second one follows after the optional AppendStartupImage call,
             ' so both writes and their refreshes must stay.
             FilePut(1, "CTK", 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe"))
             System.Windows.Forms.Application.DoEvents()
@@ -119,7 +119,7 @@ Friend Class Form8
             Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
             FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
         End If
-        ' With Form9.Text2 empty, Form7 stays visible and copycopycopycopy is skipped.
+        ' With Form9.Text2 empty, Form7 stays visible and AppendStartupImage is skipped.
         If Form9.Text2.Text = "" Then
             GoTo 1
 
@@ -128,9 +128,9 @@ Friend Class Form8
         Form7.Visible = False
         For i = 1 To 1110
         Next i
-        copycopycopycopy()
+        AppendStartupImage()
 1:
-        ' Refreshes setup1 so the offset also covers whatever copycopycopycopy may have changed
+        ' Refreshes setup1 so the offset also covers whatever AppendStartupImage may have changed
         ' when it ran.
         If FileLen(Form2.Label5.Text) < 2147483648 Then
             Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe")
@@ -324,11 +324,11 @@ Friend Class Form8
     End Sub
 
     ''' <summary>
-    ''' One-shot 10-second delay before copycopycopycopy runs.
+    ''' One-shot 10-second delay before AppendStartupImage runs.
     ''' </summary>
     Private Sub Timer4_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer4.Tick
         Timer4.Enabled = False
-        copycopycopycopy()
+        AppendStartupImage()
     End Sub
 
     Private Sub Form8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -5,7 +5,7 @@ Friend Class Form9
 	Inherits System.Windows.Forms.Form
 
 	''' <summary>
-	''' TextBox1 keeps the image's path for Module9.copycopycopycopy, and Text2 its file name: the
+	''' TextBox1 keeps the image's path for Module9.AppendStartupImage, and Text2 its file name: the
 	''' merger build embeds the image only when Text2 is not empty.
 	''' </summary>
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click

@@ -1,5 +1,5 @@
 Module Module10
-    Public Sub copycopycopy3()
+    Public Sub AppendStartupImageLater()
         ' Only starts the timer, so the work happens in its tick.
         Form8.Timer4.Enabled = True
     End Sub

@@ -9,7 +9,7 @@ Module Module9
     ''' Appends the file in Form9.TextBox1 to a setup stub under Program Files, in 20 MiB
     ''' (20971520-byte) blocks. The stub is chosen by the size of Form2.Label5 against 2 GiB.
     ''' </summary>
-    Public Sub copycopycopycopy()
+    Public Sub AppendStartupImage()
 
         If FileLen(Form2.Label5.Text) < 2147483648 Then
 
