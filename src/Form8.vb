@@ -45,14 +45,11 @@ Friend Class Form8
     ''' </summary>
     Private Sub Timer2_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer2.Tick
         Timer2.Enabled = False
-        Dim a, b, d As String
-        Dim c As Object
-        Dim sa() As String
-        Dim x, y As String
+        Dim messageText, padding As String
         Dim i As Long
         ' Takes the text between "piece: '" and the next quote in Form7.Label4. If that prefix is
         ' absent, the index (1) throws.
-        Dim b1 As String = Split(Split(Form7.Label4.Text, "piece: '")(1), "'")(0)
+        Dim lastPieceName As String = Split(Split(Form7.Label4.Text, "piece: '")(1), "'")(0)
         ' Removes the previous build so the template copy below becomes the starting point.
         If FileLen(Form2.Label5.Text) < 2147483648 Then
             If Dir(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe") <> "" Then Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe")
@@ -75,13 +72,13 @@ Friend Class Form8
             System.Windows.Forms.Application.DoEvents()
             ' Passing 1 + FileLen(setup1) as the position appends the record. Str adds a leading
             ' space to positive numbers, so a 5000-byte source gives ": 5000:".
-            FilePut(1, ".JPGM." + b1 + ":::" + Str(FileLen(Form2.Label5.Text)) + ":::" + CStr(Form2.List1.Items(0)), 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe"))
+            FilePut(1, ".JPGM." + lastPieceName + ":::" + Str(FileLen(Form2.Label5.Text)) + ":::" + CStr(Form2.List1.Items(0)), 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe"))
             FileClose(1)
         End If
         If FileLen(Form2.Label5.Text) >= 2147483648 Then
             FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", OpenMode.Binary, OpenAccess.Write)
             System.Windows.Forms.Application.DoEvents()
-            FilePut(1, ".JPGM." + b1 + ":::" + Str(FileLen(Form2.Label5.Text)) + ":::" + CStr(Form2.List1.Items(0)), 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe"))
+            FilePut(1, ".JPGM." + lastPieceName + ":::" + Str(FileLen(Form2.Label5.Text)) + ":::" + CStr(Form2.List1.Items(0)), 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe"))
             FileClose(1)
         End If
         If FileLen(Form2.Label5.Text) < 2147483648 Then
@@ -218,9 +215,9 @@ Friend Class Form8
                 Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
                 FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
             End If
-            ' Checked (1) writes MUGA, and unchecked (0) writes MUGE. An indeterminate state
-            ' writes no record.
-            If Form9.Check2.CheckState = 1 Then
+            ' Checked writes MUGA, and unchecked writes MUGE. An indeterminate state writes no
+            ' record.
+            If Form9.Check2.CheckState = CheckState.Checked Then
                 If FileLen(Form2.Label5.Text) < 2147483648 Then
                     FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe", OpenMode.Binary, OpenAccess.Write)
                     FilePut(1, "MUGAjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjj", 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe"))
@@ -234,7 +231,7 @@ Friend Class Form8
                     FileClose(1)
                 End If
             End If
-            If Form9.Check2.CheckState = 0 Then
+            If Form9.Check2.CheckState = CheckState.Unchecked Then
                 If FileLen(Form2.Label5.Text) < 2147483648 Then
                     FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe", OpenMode.Binary, OpenAccess.Write)
                     FilePut(1, "MUGEjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjjj", 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe"))
@@ -259,41 +256,41 @@ Friend Class Form8
                 Kill(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
                 FileCopy(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe")
             End If
-            y = ""
+            padding = ""
             ' Pads the text to 64 characters. A 7-character text gets 57 spaces, so the record is
             ' 4 + 64 = 68 characters. Text longer than 64 gets no padding and makes the record
             ' longer.
             For i = 1 To 64 - Len(Form9.Text1.Text)
-                y = y + " "
+                padding = padding + " "
             Next i
             ' Spaces inside the text become Chr(1), so they cannot be confused with the trailing
             ' space padding.
-            x = Replace(Form9.Text1.Text, " ", Chr(1))
+            messageText = Replace(Form9.Text1.Text, " ", Chr(1))
             System.Windows.Forms.Application.DoEvents()
-            If Form9.Check2.CheckState = 1 Then
+            If Form9.Check2.CheckState = CheckState.Checked Then
                 If FileLen(Form2.Label5.Text) < 2147483648 Then
                     FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe", OpenMode.Binary, OpenAccess.Write)
-                    FilePut(1, "MUGA" + x + y, 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe"))
+                    FilePut(1, "MUGA" + messageText + padding, 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe"))
                     System.Windows.Forms.Application.DoEvents()
                     FileClose(1)
                 End If
                 If FileLen(Form2.Label5.Text) >= 2147483648 Then
                     FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", OpenMode.Binary, OpenAccess.Write)
-                    FilePut(1, "MUGA" + x + y, 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe"))
+                    FilePut(1, "MUGA" + messageText + padding, 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe"))
                     System.Windows.Forms.Application.DoEvents()
                     FileClose(1)
                 End If
             End If
-            If Form9.Check2.CheckState = 0 Then
+            If Form9.Check2.CheckState = CheckState.Unchecked Then
                 If FileLen(Form2.Label5.Text) < 2147483648 Then
                     FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\Setup.exe", OpenMode.Binary, OpenAccess.Write)
-                    FilePut(1, "MUGE" + x + y, 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe"))
+                    FilePut(1, "MUGE" + messageText + padding, 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1.exe"))
                     System.Windows.Forms.Application.DoEvents()
                     FileClose(1)
                 End If
                 If FileLen(Form2.Label5.Text) >= 2147483648 Then
                     FileOpen(1, Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup_.NET.exe", OpenMode.Binary, OpenAccess.Write)
-                    FilePut(1, "MUGE" + x + y, 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe"))
+                    FilePut(1, "MUGE" + messageText + padding, 1 + FileLen(Environ("ProgramFiles") + "\Miroro.NET\Advanced Splitter\setup1_.NET.exe"))
                     System.Windows.Forms.Application.DoEvents()
                     FileClose(1)
                 End If
