@@ -3,7 +3,6 @@ Option Explicit On
 Imports VB = Microsoft.VisualBasic
 Partial Friend Class Form7
 	Inherits System.Windows.Forms.Form
-	Private intpercent As Short
 	Private Const HWND_TOPMOST As Short = -1
 	Private Const HWND_NOTOPMOST As Short = -2
 	Private Const SWP_NOMOVE As Short = &H2s
@@ -39,10 +38,9 @@ Partial Friend Class Form7
     End Sub
     Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
         On Error Resume Next
-        Dim answer As String
-        answer = CStr(MsgBox("Are you sure you want to cancel the splitting process?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Advanced Splitter"))
-        ' Both sides go through CStr, so they are equal exactly when Yes was chosen.
-        If answer = CStr(MsgBoxResult.Yes) Then
+        Dim answer As MsgBoxResult
+        answer = MsgBox("Are you sure you want to cancel the splitting process?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Advanced Splitter")
+        If answer = MsgBoxResult.Yes Then
             Label5.Text = "tuna"
             On Error Resume Next
             ' The executable path is quoted because the Program Files folder can contain spaces.
@@ -52,7 +50,7 @@ Partial Friend Class Form7
             Shell(Replace("""" & Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\advsplitter.exe"" -tuna:", "\", "/") & Form2.Text1.Text, AppWinStyle.NormalFocus)
             End
         End If
-        If answer = CStr(MsgBoxResult.No) Then
+        If answer = MsgBoxResult.No Then
             Exit Sub
         End If
     End Sub
