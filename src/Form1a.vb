@@ -26,14 +26,10 @@ Friend Class Form1a
 	End Sub
 	
 	Private Sub Label4_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Label4.MouseDown
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         On Error Resume Next
         ' Errors are ignored here, so the program still ends even if the launch fails. The path is
         ' quoted for its spaces, and its "\" become "/" so that Mono finds the program's folder.
-        Shell(Replace("""" & Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\advsplitter.exe""", "\", "/"), 1)
+        Shell(Replace("""" & Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\advsplitter.exe""", "\", "/"), AppWinStyle.NormalFocus)
         End
 	End Sub
 	'---------------------------------------------------------------------------------
@@ -56,7 +52,7 @@ Friend Class Form1a
         Dim j As Long
         Dim S As String
 		Dim F As String
-		Dim dirCount As String
+		Dim subFolders As String
 		
 		DelTree = -1
         ' Errors are not raised. Each step checks Err.Number, and the first failure becomes the
@@ -87,7 +83,7 @@ Friend Class Form1a
 				If (A And vbDirectory) Then
 					' Subfolders are only collected here and removed after the loop, because Dir
 					' keeps a single search and a recursive call would reset it.
-					dirCount = dirCount & S & vbNullChar
+					subFolders = subFolders & S & vbNullChar
 				Else
 					' Any attribute, such as read-only, is cleared first so that Kill can remove
 					' the file.
@@ -104,10 +100,10 @@ Friend Class Form1a
 
 		' We now have a string that contains all the directories in the current
 		' folder
-		Do While Len(dirCount)
-			i = InStr(dirCount, vbNullChar)
-            F = Strings.Left(dirCount, i - 1)
-            dirCount = Mid(dirCount, i + 1)
+		Do While Len(subFolders)
+			i = InStr(subFolders, vbNullChar)
+            F = Strings.Left(subFolders, i - 1)
+            subFolders = Mid(subFolders, i + 1)
             j = DelTree((strDir & "\" & F))
 			' A failure in a subfolder stops the whole delete, and this folder is left in place.
 			If j Then DelTree = j : Exit Function

@@ -11,7 +11,7 @@ Friend Class Form1b
     Private Const TOPMOST_FLAGS As Short = SWP_NOMOVE Or SWP_NOSIZE
     Private Declare Function SetWindowPos Lib "User32" (ByVal hwnd As IntPtr, ByVal hWndInsertAfter As IntPtr, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal wFlags As Integer) As Integer
     Public Sub MakeNormal(ByRef hwnd As Long)
-        Call SetWindowPos(hwnd, HWND_NOTOPMOST, 0, CInt(0), 0, 0, TOPMOST_FLAGS)
+        Call SetWindowPos(hwnd, HWND_NOTOPMOST, 0, 0, 0, 0, TOPMOST_FLAGS)
     End Sub
     Public Sub MakeTopMost(ByRef hwnd As Long)
         Call SetWindowPos(hwnd, HWND_TOPMOST, 0, 0, 0, 0, TOPMOST_FLAGS)
