@@ -45,7 +45,7 @@ Partial Friend Class Form7
             On Error Resume Next
             ' The executable path is quoted because the Program Files folder can contain spaces.
             ' Its "\" become "/", which Windows takes too and Mono needs to find the program's folder.
-            ' The job text after -tuna: is passed unquoted, and End stops this process right
+            ' The folder after -tuna: is passed unquoted, and End stops this process right
             ' after.
             Shell(Replace("""" & Environ("ProgramFiles") & "\Miroro.NET\Advanced Splitter\advsplitter.exe"" -tuna:", "\", "/") & Form2.Text1.Text, AppWinStyle.NormalFocus)
             End
